@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Starts the program as if on the Windows release named (see stubs/windows-release.sh), through the
+# stand-ins in stubs/. Run test.sh once first: it installs what is needed.
+set -euo pipefail
+cd "$(dirname "$0")"
+bash stubs/windows-release.sh "${1:-11-24H2}"
+dotnet build src/tvSettings.vbproj
+run=(mono src/bin/Debug/net48/tvSettings.exe)
+if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a "${run[@]}"); fi
+"${run[@]}"
