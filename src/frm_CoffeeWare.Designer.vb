@@ -37,12 +37,14 @@ Partial Class frm_CoffeeWare
         'lbl_Select
         '
         Me.lbl_Select.AutoSize = True
+        Me.lbl_Select.ForeColor = System.Drawing.Color.White
         Me.lbl_Select.Location = New System.Drawing.Point(12, 256)
         Me.lbl_Select.Name = "lbl_Select"
         Me.lbl_Select.TabIndex = 1
         '
         'lbx_Donate_List
         '
+        Me.lbx_Donate_List.BackColor = System.Drawing.Color.White
         Me.lbx_Donate_List.ItemHeight = 15
         Me.lbx_Donate_List.Location = New System.Drawing.Point(12, 280)
         Me.lbx_Donate_List.Name = "lbx_Donate_List"
