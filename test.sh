@@ -2,7 +2,7 @@
 # Installs what the build and the tests need (Debian packages), builds, and runs the tests under Xvfb.
 set -euo pipefail
 cd "$(dirname "$0")"
-packages=(mono-complete xvfb xauth libgdiplus)
+packages=(mono-complete xvfb xauth libgdiplus python3-aiosmtpd)
 dpkg -s "${packages[@]}" >/dev/null 2>&1 || { apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y "${packages[@]}"; }
 dotnet build tests/Tests.vbproj
 runner="$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
