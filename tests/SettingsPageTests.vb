@@ -33,6 +33,8 @@ Public Class SettingsPageTests
             Dim root = f.TV_W11_24H2.Nodes(0)
             f.TV_W11_24H2.SelectedNode = root.Nodes("Node_0").Nodes("Node_0_1")
             Raise(f.TV_W11_24H2, "OnNodeMouseDoubleClick", New TreeNodeMouseClickEventArgs(f.TV_W11_24H2.SelectedNode, MouseButtons.Left, 2, 0, 0))
+            ' Each page starts a process of its own: wait for the first page's line before the second starts.
+            Assert.Equal({"ms-settings:sound"}, Opened(1))
             f.TV_W11_24H2.SelectedNode = root.Nodes("Node_home")
             Raise(f.TV_W11_24H2, "OnKeyUp", New KeyEventArgs(Keys.Enter))
             Assert.Equal({"ms-settings:sound", "ms-settings:home"}, Opened(2))
