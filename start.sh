@@ -9,14 +9,8 @@ pages="${TMPDIR:-/tmp}/tvSettings-pages"
 bash stubs/ms-settings-app.sh --links "$pages"
 export PATH="$pages:$PATH" MS_SETTINGS_LOG="${MS_SETTINGS_LOG:-$pages/opened.log}"
 echo "Settings pages opened are logged in $MS_SETTINGS_LOG"
-# The author's mail server stand-in, stopped when the program ends: mail.author.example is this
-# machine, and Mono trusts the stand-in's certificate.
-mail="${TMPDIR:-/tmp}/tvSettings-mail"
-grep -q ' mail\.author\.example$' /etc/hosts || echo '127.0.0.1 mail.author.example' >> /etc/hosts
-/usr/bin/python3 stubs/mail-server.py "$mail" &
-trap "kill $!" EXIT
-for _ in $(seq 50); do [ -s "$mail/cert.pem" ] && break; sleep 0.2; done
-cert-sync --quiet "$mail/cert.pem"
+# The author's mail server stand-in, stopped when the program ends.
+source stubs/mail-server.sh
 dotnet build src/tvSettings.vbproj
 run=(mono src/bin/Debug/net48/tvSettings.exe)
 if [ -z "${DISPLAY:-}" ]; then run=(xvfb-run -a "${run[@]}"); fi

@@ -10,5 +10,7 @@ runner="$(dotnet nuget locals global-packages --list | sed 's/^global-packages: 
 pages=$(mktemp -d)
 bash stubs/ms-settings-app.sh --links "$pages"
 export PATH="$pages:$PATH" MS_SETTINGS_LOG="$pages/opened.log"
+# The author's mail server stand-in, stopped when the tests end; it names its folder in MAIL_STAND_IN_FOLDER.
+source stubs/mail-server.sh
 cd tests/bin/Debug/net48
 xvfb-run -a mono "$runner" Tests.dll

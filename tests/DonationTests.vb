@@ -2,8 +2,9 @@ Imports tvSettings
 Imports App = tvSettings.My
 
 ''' <summary>
-''' The donation window, the bank details it opens and the rules of the thank-you mail form. No test
-''' sends mail or shows a message box.
+''' The donation window, the bank details it opens and the rules of the thank-you mail form. The mail
+''' test sends to the mail stand-in that the README's test command starts, and answers its own
+''' message boxes; no other test shows one.
 ''' </summary>
 Public Class DonationTests
 
@@ -22,6 +23,41 @@ Public Class DonationTests
             Assert.True(bank.pct_Coffee_Cake.Visible)
         Finally
             coffee.Close()
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Submit_MailsTheDonorsAddressToTheAuthor()
+        Dim folder = Environment.GetEnvironmentVariable("MAIL_STAND_IN_FOLDER")
+        For Each old In IO.Directory.GetFiles(folder, "*.eml")
+            IO.File.Delete(old)
+        Next
+        Dim f = LoadMain("11-24H2")
+        ' Answers each message box as a user does with Enter: Yes to the confirmation, OK to the result.
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(b) b.GetType().Name = "MessageBoxForm" AndAlso b.Visible).ToList()
+                                        box.AcceptButton.PerformClick()
+                                    Next
+                                End Sub
+        Try
+            f.Menu_CoffeeWare.PerformClick()
+            App.MyProject.Forms.frm_CoffeeWare.btn_Display_Bank.PerformClick()
+            Dim bank = App.MyProject.Forms.frm_BankInfo
+            bank.txt_Name.Text = "Yamada"
+            bank.txt_Address_1.Text = "donor"
+            bank.txt_Address_2.Text = "example.com"
+            bank.txt_Comment.Text = "Thank you"
+            answer.Start()
+            bank.btn_Submit.PerformClick()
+            Dim mail = IO.File.ReadAllText(IO.Directory.GetFiles(folder, "*.eml").Single())
+            Assert.Matches("(?m)^To: from_user@author\.example\r?$", mail)
+            Assert.Matches("(?m)^From: ""Yamada"" <donor@example\.com>\r?$", mail)
+            Assert.Matches("(?m)^Cc: donor@example\.com\r?$", mail)
+            Assert.Matches("(?m)^Subject: .*Yamada", mail)
+        Finally
+            answer.Dispose()
             f.Close()
         End Try
     End Sub
