@@ -7,4 +7,7 @@ grep -q ' mail\.author\.example$' /etc/hosts || echo '127.0.0.1 mail.author.exam
 trap "kill $!" EXIT
 # It makes its certificate, then listens.
 for _ in $(seq 50); do (: < /dev/tcp/127.0.0.1/587) 2>/dev/null && break; sleep 0.2; done
+# The first run adds the certificate; a second drops from Mono's store those of earlier stand-ins
+# (same name, another key), which otherwise now and then fail the check.
+cert-sync --quiet "$MAIL_STAND_IN_FOLDER/cert.pem"
 cert-sync --quiet "$MAIL_STAND_IN_FOLDER/cert.pem"
