@@ -43,7 +43,9 @@ Public Class DonationTests
                                 End Sub
         Try
             f.Menu_CoffeeWare.PerformClick()
-            App.MyProject.Forms.frm_CoffeeWare.btn_Display_Bank.PerformClick()
+            Dim coffee = App.MyProject.Forms.frm_CoffeeWare
+            coffee.lbx_Donate_List.SelectedIndex = 0
+            coffee.btn_Display_Bank.PerformClick()
             Dim bank = App.MyProject.Forms.frm_BankInfo
             bank.txt_Name.Text = "Yamada"
             bank.txt_Address_1.Text = "donor"
