@@ -269,11 +269,11 @@ Partial Class frm_Main
         TV_W11_24H2.Focus()        'ツリービューをアクティブ表示
     End Sub
     ''' <summary>
-    ''' Any released key runs the same action as a double-click, so the keyboard can open a setting
-    ''' too.
+    ''' A released Enter key runs the same action as a double-click, so the keyboard can open a
+    ''' setting too; the arrow keys only move the selection.
     ''' </summary>
     Private Sub TV_W11_24H2_KeyUp(sender As Object, e As KeyEventArgs) Handles TV_W11_24H2.KeyUp    'ツリービューでキーを離した場合
-        cls_TreeView.prc_TV_W11_24H2()
+        If e.KeyCode = Keys.Enter Then cls_TreeView.prc_TV_W11_24H2()
     End Sub
 
     Private Sub TreeView_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView_1903_JP.AfterSelect, TreeView_1909_JP.AfterSelect, TreeView_2004_JP.AfterSelect, TreeView_20H2_JP.AfterSelect, TreeView_21H1_JP.AfterSelect, TV_W11_22H2.AfterSelect, TV_W10_22H2.AfterSelect, TV_W11_23H2.AfterSelect, TV_W11_24H2.AfterSelect 'ツリービューの選択が変わった場合

@@ -1,8 +1,8 @@
 Imports System.Reflection
 
 ''' <summary>
-''' A double-click (or a released key in 24H2) opens the selected entry's Settings page. The README's
-''' test command puts the Settings app stand-in on PATH and names its log in MS_SETTINGS_LOG.
+''' A double-click (or a released Enter key in 24H2) opens the selected entry's Settings page. The
+''' README's test command puts the Settings app stand-in on PATH and names its log in MS_SETTINGS_LOG.
 ''' </summary>
 Public Class SettingsPageTests
     Private ReadOnly log As String = Environment.GetEnvironmentVariable("MS_SETTINGS_LOG")
@@ -27,7 +27,7 @@ Public Class SettingsPageTests
     End Function
 
     <Fact>
-    Sub W11_24H2_DoubleClickAndKeyUp_OpenTheSelectedEntrysPage()
+    Sub W11_24H2_DoubleClickAndEnter_OpenTheSelectedEntrysPage_AnArrowKeyDoesNot()
         Dim f = LoadMain("11-24H2")
         Try
             Dim root = f.TV_W11_24H2.Nodes(0)
@@ -36,6 +36,7 @@ Public Class SettingsPageTests
             ' Each page starts a process of its own: wait for the first page's line before the second starts.
             Assert.Equal({"ms-settings:sound"}, Opened(1))
             f.TV_W11_24H2.SelectedNode = root.Nodes("Node_home")
+            Raise(f.TV_W11_24H2, "OnKeyUp", New KeyEventArgs(Keys.Down))
             Raise(f.TV_W11_24H2, "OnKeyUp", New KeyEventArgs(Keys.Enter))
             Assert.Equal({"ms-settings:sound", "ms-settings:home"}, Opened(2))
         Finally
