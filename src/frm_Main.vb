@@ -276,7 +276,7 @@ Partial Class frm_Main
         If e.KeyCode = Keys.Enter Then cls_TreeView.prc_TV_W11_24H2()
     End Sub
 
-    Private Sub TreeView_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView_1903_JP.AfterSelect, TreeView_1909_JP.AfterSelect, TreeView_2004_JP.AfterSelect, TreeView_20H2_JP.AfterSelect, TreeView_21H1_JP.AfterSelect, TV_W11_22H2.AfterSelect, TV_W10_22H2.AfterSelect, TV_W11_23H2.AfterSelect, TV_W11_24H2.AfterSelect 'ツリービューの選択が変わった場合
+    Private Sub TreeView_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles TreeView_1903_JP.AfterSelect, TreeView_1909_JP.AfterSelect, TreeView_2004_JP.AfterSelect, TreeView_20H2_JP.AfterSelect, TreeView_21H1_JP.AfterSelect, TreeView_21H2_JP.AfterSelect, TV_W11_22H2.AfterSelect, TV_W10_22H2.AfterSelect, TV_W11_23H2.AfterSelect, TV_W11_24H2.AfterSelect 'ツリービューの選択が変わった場合
         If Is_Ignore_NodeSelect Then Return ' 一時停止中は無視
         MyBase.Select()  ' tv. Select() ではなく、親フォームで Select()
     End Sub
