@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 
 Public Class frm_BankInfo
     ''' <summary>
-    ''' Set by prc_Input_Check and used by prc_Send_Mail as both From and CC.
+    ''' Set by prc_Input_Check and used by prc_Send_Mail as both Reply-To and CC.
     ''' </summary>
     Dim mailAddress As String
     Dim is_Error_Exist As Boolean = False
@@ -106,7 +106,9 @@ Public Class frm_BankInfo
             '送信元のドメインはSMTPホストが認めるドメインでないとエラーになる。
             '例えば、SMTPホストが example.comドメインを認めればfrom@example.comで送信出来るが、
             'sample.comドメインを認めなければfrom@sample.comでは送信は出来ない。
-            .From = New MailAddress(mailAddress, dspName)
+            'そのため送信元は作者のドメインのアドレスとし、賛助者のアドレスは返信先と CC にする。
+            .From = New MailAddress("from_user@author.example", dspName)
+            .ReplyToList.Add(mailAddress)
 
             ' 宛先に To を設定する
             .To.Add("from_user@author.example")

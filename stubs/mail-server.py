@@ -3,8 +3,8 @@
 
 It listens on port 587 of this machine, offers STARTTLS with a self-signed certificate for
 mail.author.example (made in FOLDER on first use), requires it before the login, accepts any login,
-and stores every message it receives as FOLDER/<time>.eml, printing a line (with its subject) for
-each.
+refuses a sender outside author.example, as a mail host does with a domain it does not serve, and
+stores every message it receives as FOLDER/<time>.eml, printing a line (with its subject) for each.
 Usage: mail-server.py FOLDER   (port 587 needs root)
 """
 import email
@@ -20,11 +20,19 @@ from aiosmtpd.controller import Controller
 from aiosmtpd.smtp import AuthResult
 
 HOST = "mail.author.example"
+DOMAIN = "author.example"
 
 
 class Store:
     def __init__(self, folder):
         self.folder = folder
+
+    async def handle_MAIL(self, server, session, envelope, address, mail_options):
+        if not address.lower().endswith("@" + DOMAIN):
+            return "553 5.7.1 Sender address not accepted: not a domain of this host"
+        envelope.mail_from = address
+        envelope.mail_options.extend(mail_options)
+        return "250 OK"
 
     async def handle_DATA(self, server, session, envelope):
         path = os.path.join(self.folder, time.strftime("%Y%m%d-%H%M%S-") + str(time.time_ns() % 10**9) + ".eml")

@@ -55,7 +55,9 @@ Public Class DonationTests
             bank.btn_Submit.PerformClick()
             Dim mail = IO.File.ReadAllText(IO.Directory.GetFiles(folder, "*.eml").Single())
             Assert.Matches("(?m)^To: from_user@author\.example\r?$", mail)
-            Assert.Matches("(?m)^From: ""Yamada"" <donor@example\.com>\r?$", mail)
+            ' The host takes only senders of its own domain: the donor's address is the one to reply to.
+            Assert.Matches("(?m)^From: ""Yamada"" <from_user@author\.example>\r?$", mail)
+            Assert.Matches("(?m)^Reply-To: donor@example\.com\r?$", mail)
             Assert.Matches("(?m)^Cc: donor@example\.com\r?$", mail)
             Assert.Matches("(?m)^Subject: .*Yamada", mail)
         Finally
