@@ -320,6 +320,7 @@ Partial Public Class cls_TreeView
             URLname.StartInfo.FileName = URI
             URLname.Start()
         End If
+        URLname.Dispose()
 
     End Sub
 End Class

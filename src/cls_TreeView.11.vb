@@ -481,6 +481,7 @@ Partial Public Class cls_TreeView
             x_Process.StartInfo.FileName = x_Uri
             x_Process.Start()
         End If
+        x_Process.Dispose()
 
 
     End Sub

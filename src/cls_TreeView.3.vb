@@ -326,6 +326,7 @@ Partial Public Class cls_TreeView
             p.StartInfo.FileName = wrt
             p.Start()
         End If
+        p.Dispose()
 
     End Sub
 

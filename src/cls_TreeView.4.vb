@@ -301,6 +301,7 @@ Partial Public Class cls_TreeView
             ' execute off, the URI would be treated as a file path and Start would fail.
             myProcess.Start()
         End If
+        myProcess.Dispose()
     End Sub
 
 End Class

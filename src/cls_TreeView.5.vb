@@ -329,6 +329,7 @@ Partial Public Class cls_TreeView : Inherits frm_Main
             myProcess.StartInfo.FileName = myURI_MetroApp
             myProcess.Start()
         End If
+        myProcess.Dispose()
 
     End Sub
 

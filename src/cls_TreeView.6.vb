@@ -301,6 +301,7 @@ Partial Public Class cls_TreeView : Inherits frm_Main
             ' to the caller.
             oProcess.Start()
         End If
+        oProcess.Dispose()
     End Sub
 
 #End Region

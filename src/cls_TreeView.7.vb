@@ -314,6 +314,7 @@ Partial Public Class cls_TreeView
             pWin32.StartInfo.FileName = uriScheme
             pWin32.Start()
         End If
+        pWin32.Dispose()
 
     End Sub
 

@@ -295,6 +295,7 @@ Partial Public Class cls_TreeView
                 MsgBox("「設定」が開いているなら閉じてください")
             End Try
         End If
+        et.Dispose()
 
     End Sub
 

@@ -311,6 +311,7 @@ Partial Public Class cls_TreeView
             ' in this method catches it, so it reaches whoever called prc_TV_W11_22H2.
             myProcess.Start()
         End If
+        myProcess.Dispose()
     End Sub
 
 #End Region

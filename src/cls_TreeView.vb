@@ -10,5 +10,6 @@ Partial Public Class cls_TreeView
             proc.StartInfo.FileName = cmdRun
             proc.Start()
         End If
+        proc.Dispose()
     End Sub
 End Class
