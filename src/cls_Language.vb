@@ -99,7 +99,7 @@ Public Class cls_Language : Inherits frm_Main
             ' each amount twice.
             .lbx_Donate_List.Items.Clear()
             .lbx_Donate_List.Items.Add("    500円  -  コーヒー１杯")
-            .lbx_Donate_List.Items.Add("  1.000円  -  コーヒー２杯")
+            .lbx_Donate_List.Items.Add("  1,000円  -  コーヒー２杯")
             .lbx_Donate_List.Items.Add("  1,500円  -  コーヒーとケーキ")
             .btn_Display_Bank.Text = "　　振込先 表示"
         End With
