@@ -72,7 +72,7 @@ Partial Public Class cls_TreeView
                 myValue = "ms-settings:camera"
             Case "Node_1_5" 'Mouse & touchpad
                 myValue = "ms-settings:mousetouchpad"
-            Case "Node_1_6" 'Typing
+            Case "Node_1_6" 'Touchpad
                 myValue = "ms-settings:devices-touchpad"
             Case "Node_1_7" 'Pen and Windows ink
                 myValue = "ms-settings:pen"
@@ -171,9 +171,9 @@ Partial Public Class cls_TreeView
                 myValue = ""
             Case "Node_6_0" 'Date & time
                 myValue = "ms-settings:dateandtime"
-            Case "Node_6_1" 'Region
+            Case "Node_6_1" 'Language & region
                 myValue = ""
-            Case "Node_6_2" 'Language
+            Case "Node_6_2" 'Typing
                 myValue = "ms-settings:typing"
             Case "Node_6_3" 'speech
                 myValue = "ms-settings:speech"
