@@ -1,10 +1,6 @@
 Option Strict On
 Imports System.Diagnostics.Debug
 
-#Enable Warning IDE1006   ' 大文字と小文字を区別 参照解除
-#Enable Warning BC42105   ' 値は必ず返されます
-#Enable Warning BC42105   ' 値は必ず返されます
-
 ''' <summary>
 ''' Shared settings and captions are written through frm_Main and the other forms named below, never
 ''' through this instance's own inherited controls.

@@ -1,13 +1,3 @@
-#Enable Warning IDE1006   ' 大文字と小文字を区別 参照解除
-#Enable Warning BC42105   ' 値は必ず返されます
-#Enable Warning BC42105   ' 値は必ず返されます
-#Enable Warning IDE1006   ' 大文字と小文字を区別 参照解除
-#Enable Warning BC42105   ' 値は必ず返されます
-#Enable Warning BC42105   ' 値は必ず返されます
-#Enable Warning IDE1006   ' 大文字と小文字を区別 参照解除
-#Enable Warning BC42105   ' 値は必ず返されます
-#Enable Warning BC42105   ' 値は必ず返されます
-
 ''' <summary>
 ''' Sets expansion, selection and window height for all ten release trees together; every tree must
 ''' have at least one root node.
