@@ -148,17 +148,16 @@ Public Class cls_Node : Inherits frm_Main
     Public Sub prc_Node_Collapse_All()
 #Disable Warning IDE1006   ' 大文字と小文字を区別
         With frm_Main
-            ' FRM_Main and frm_Main name the same thing, since Visual Basic ignores case.
-            FRM_Main.TreeView_1903_JP.CollapseAll()
-            FRM_Main.TreeView_1909_JP.CollapseAll()
-            FRM_Main.TreeView_2004_JP.CollapseAll()
-            FRM_Main.TreeView_20H2_JP.CollapseAll()
-            FRM_Main.TreeView_21H1_JP.CollapseAll()
-            FRM_Main.TreeView_21H2_JP.CollapseAll()
-            FRM_Main.TV_W10_22H2.CollapseAll()
-            FRM_Main.TV_W11_22H2.CollapseAll()
-            FRM_Main.TV_W11_23H2.CollapseAll()
-            FRM_Main.TV_W11_24H2.CollapseAll()
+            frm_Main.TreeView_1903_JP.CollapseAll()
+            frm_Main.TreeView_1909_JP.CollapseAll()
+            frm_Main.TreeView_2004_JP.CollapseAll()
+            frm_Main.TreeView_20H2_JP.CollapseAll()
+            frm_Main.TreeView_21H1_JP.CollapseAll()
+            frm_Main.TreeView_21H2_JP.CollapseAll()
+            frm_Main.TV_W10_22H2.CollapseAll()
+            frm_Main.TV_W11_22H2.CollapseAll()
+            frm_Main.TV_W11_23H2.CollapseAll()
+            frm_Main.TV_W11_24H2.CollapseAll()
             '   最初に選択を移動
             .TreeView_1903_JP.SelectedNode = .TreeView_1903_JP.Nodes(0)
             .TreeView_1909_JP.SelectedNode = .TreeView_1909_JP.Nodes(0)
@@ -186,14 +185,14 @@ Public Class cls_Node : Inherits frm_Main
     ''' </summary>
     Private Sub prc_Change_Height(heightType As Integer)
 #Disable Warning IDE1006   ' 大文字と小文字を区別
-        With FRM_Main
-            Dim MyWidth As Integer = FRM_Main.Width
+        With frm_Main
+            Dim MyWidth As Integer = frm_Main.Width
             If heightType = 0 Then
-                FRM_Main.Size = New Size(MyWidth, 300)  '下に連絡先を記載したので 850 → 400, 500 → 300
+                frm_Main.Size = New Size(MyWidth, 300)  '下に連絡先を記載したので 850 → 400, 500 → 300
             Else
                 '下位（Total）まで全表示
-                Dim MyHeight As Integer = Screen.PrimaryScreen.Bounds.Height - FRM_Main.Top - 100
-                FRM_Main.Size = New Size(MyWidth, MyHeight)
+                Dim MyHeight As Integer = Screen.PrimaryScreen.Bounds.Height - frm_Main.Top - 100
+                frm_Main.Size = New Size(MyWidth, MyHeight)
             End If
         End With
 #Enable Warning IDE1006   ' 大文字と小文字を区別
