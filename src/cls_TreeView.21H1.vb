@@ -1,6 +1,3 @@
-Imports System.Management
-Imports Microsoft.Win32
-
 Partial Public Class cls_TreeView : Inherits frm_Main
 #Region "Process Selected Treeview Node (per TreeView)"
 

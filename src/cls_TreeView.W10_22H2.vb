@@ -1,10 +1,3 @@
-Imports tvSettings.if_ImmersiveControlPanel
-Imports tvSettings.cls_Const
-Imports tvSettings.cls_glbVar
-Imports System.Management
-Imports Microsoft.Win32
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-
 Partial Public Class cls_TreeView
     Inherits frm_Main
 

@@ -1,7 +1,3 @@
-Imports System.Management
-Imports System.Security.Permissions
-Imports System.Security.Principal
-
 Partial Public Class cls_TreeView
     Inherits frm_Main
 
