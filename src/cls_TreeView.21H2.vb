@@ -30,7 +30,7 @@ Partial Public Class cls_TreeView
 
         Dim tvJpNode As TreeNode = frm_Main.TreeView_21H2_JP.SelectedNode
         ' The process is created on every call but only started when a URI was found.
-        Dim pWin32 As New Process
+        Dim myProcess As New Process
         ' An empty string means "open nothing". Any node name not listed below keeps this value,
         ' so it is ignored instead of raising an error.
         Dim uriScheme As String = ""
@@ -311,10 +311,10 @@ Partial Public Class cls_TreeView
             ' which depends on UseShellExecute being True, the .NET Framework default. Setting it
             ' to False would make Start treat the URI as an executable path. If no handler is
             ' registered for the scheme, Start throws, and nothing here catches it.
-            pWin32.StartInfo.FileName = uriScheme
-            pWin32.Start()
+            myProcess.StartInfo.FileName = uriScheme
+            myProcess.Start()
         End If
-        pWin32.Dispose()
+        myProcess.Dispose()
 
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class cls_TreeView
         ' A node must be selected before this runs, because nd.Name is read without a check.
         nd = frm_Main.TV_W10_22H2.SelectedNode
         ' Only started when cmd is not empty. For headings it is created and left unused.
-        Dim et As New Process
+        Dim myProcess As New Process
         ' Starts empty so any name not listed below opens nothing.
         Dim cmd As String = ""
         ' The match is on the exact Name string. Renaming a node in the designer, or adding one
@@ -279,16 +279,16 @@ Partial Public Class cls_TreeView
                 ' ProcessStartInfo.UseShellExecute defaults to True on .NET Framework, so the
                 ' shell hands the URI to Settings. Turning shell execution off would make every
                 ' item fail.
-                et.StartInfo.FileName = cmd
+                myProcess.StartInfo.FileName = cmd
                 'プロセスの開始
-                et.Start()
+                myProcess.Start()
             Catch ex As Exception
                 ' Every exception from Start lands here, so this same message appears whatever
                 ' made the launch fail.
                 MsgBox("「設定」が開いているなら閉じてください")
             End Try
         End If
-        et.Dispose()
+        myProcess.Dispose()
 
     End Sub
 

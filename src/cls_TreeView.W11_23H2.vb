@@ -10,7 +10,7 @@ Partial Public Class cls_TreeView
         ' A new Process is created on each call, and Start runs at most once per call. On .NET
         ' Framework, UseShellExecute defaults to True, so the shell resolves the ms-settings:
         ' scheme and a URI works as FileName.
-        Dim URLname As New Process
+        Dim myProcess As New Process
         Dim URI As String = ""
         ' Keys follow Node_<group>_<index>. Adding or moving a tree entry needs a matching Case
         ' here, or the entry silently does nothing.
@@ -19,8 +19,8 @@ Partial Public Class cls_TreeView
             ' open the page a second time.
             Case "Node_home"
                 URI = ""
-                URLname.StartInfo.FileName = "ms-settings:home"
-                URLname.Start()
+                myProcess.StartInfo.FileName = "ms-settings:home"
+                myProcess.Start()
             ' Group headings (Node_0 to Node_10) keep URI empty, so picking one does nothing.
             ' Node_1 is the only one that opens a page, devices.
             Case "Node_0"
@@ -317,10 +317,10 @@ Partial Public Class cls_TreeView
         ' An empty URI marks an entry with no known page and skips Start. Setting a Case to ""
         ' disables that entry, and any other text makes it launch.
         If URI.Length > 0 Then
-            URLname.StartInfo.FileName = URI
-            URLname.Start()
+            myProcess.StartInfo.FileName = URI
+            myProcess.Start()
         End If
-        URLname.Dispose()
+        myProcess.Dispose()
 
     End Sub
 End Class
