@@ -9,7 +9,7 @@ Public Class frm_BankInfo
     Dim mailAddress As String
     Dim is_Error_Exist As Boolean = False
 
-    Private Sub frm_Bank_Info_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frm_BankInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         lbl_Msg.Text = ""
         lbl_Donate_Fee.Text = frm_CoffeeWare.lbx_Donate_List.Text
@@ -42,7 +42,7 @@ Public Class frm_BankInfo
         End If
     End Sub
 
-    Private Sub btn_SendMail_Click(sender As Object, e As EventArgs) Handles btn_Submit.Click
+    Private Sub btn_Submit_Click(sender As Object, e As EventArgs) Handles btn_Submit.Click
 
         prc_Input_Check()
 
@@ -232,11 +232,11 @@ Public Class frm_BankInfo
 
     End Function
 
-    Private Sub btn_SendMail_MouseEnter(sender As Object, e As EventArgs) Handles btn_Submit.MouseEnter
+    Private Sub btn_Submit_MouseEnter(sender As Object, e As EventArgs) Handles btn_Submit.MouseEnter
         btn_Submit.BackColor = Color.Yellow
     End Sub
 
-    Private Sub btn_SendMail_MouseLeave(sender As Object, e As EventArgs) Handles btn_Submit.MouseLeave
+    Private Sub btn_Submit_MouseLeave(sender As Object, e As EventArgs) Handles btn_Submit.MouseLeave
         btn_Submit.BackColor = Color.PaleTurquoise
     End Sub
 End Class
