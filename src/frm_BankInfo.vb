@@ -71,7 +71,7 @@ Public Class frm_BankInfo
         ' This rejects input when the name is empty or the part before "@" has fewer than 3
         ' characters. The part after "@" is not checked here, because Submit is only enabled while
         ' it has text.
-        If (Not (txt_Name.Text.Length >= 1 AndAlso txt_Address_1.Text.Length >= 3)) OrElse txt_Address_1.Text.Length < 3 Then
+        If txt_Name.Text.Length < 1 OrElse txt_Address_1.Text.Length < 3 Then
             MessageBox.Show("未入力、または文字が少なすぎる項目があります。" + Chr(13) + "入力内容を見直してください。")
             is_Error_Exist = True
             txt_Name.Select()
